@@ -65,11 +65,15 @@ Public Class Form1Tests
         GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
+    Private Sub SelectTab(ByVal page As String)
+        Find(Of TabControl)(form, "TabControl1").SelectedTab = Find(Of TabPage)(form, page)
+    End Sub
+
     Private Sub ShowServicePage()
         Dim logo As PictureBox = Find(Of PictureBox)(form, "PictureBox1")
         Raise(logo, "OnClick")
         Raise(logo, "OnDoubleClick")
-        Find(Of TabControl)(form, "TabControl1").SelectedTab = Find(Of TabPage)(form, "TabPage6")
+        SelectTab("TabPage6")
     End Sub
 
     Private Shared Function Lines(ByVal ParamArray fields As String()) As String
@@ -110,20 +114,19 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ModelChoiceSwitchesTheModelsControls()
-        Dim tabs As TabControl = Find(Of TabControl)(form, "TabControl1")
         Dim modelControls As Control() = {Find(Of Control)(form, "BoxEmulationSelect"), Find(Of Control)(form, "Label12"),
                                           Find(Of Control)(form, "BoxMediaPowerUp"), Find(Of Control)(form, "Label25")}
 
         Find(Of RadioButton)(form, "RadioButton2").PerformClick()
         Assert.Equal({False, False, True, True}, modelControls.Select(Function(c) c.Enabled))
-        tabs.SelectedTab = Find(Of TabPage)(form, "TabPage3")
+        SelectTab("TabPage3")
         Assert.True(Find(Of Control)(form, "BoxModeRepeatKey2").Visible)
         Assert.False(Find(Of Control)(form, "BoxModeRepeatKey").Visible)
 
-        tabs.SelectedTab = Find(Of TabPage)(form, "TabPage5")
+        SelectTab("TabPage5")
         Find(Of RadioButton)(form, "RadioButton1").PerformClick()
         Assert.Equal({True, True, False, False}, modelControls.Select(Function(c) c.Enabled))
-        tabs.SelectedTab = Find(Of TabPage)(form, "TabPage3")
+        SelectTab("TabPage3")
         Assert.False(Find(Of Control)(form, "BoxModeRepeatKey2").Visible)
         Assert.True(Find(Of Control)(form, "BoxModeRepeatKey").Visible)
     End Sub
@@ -133,7 +136,7 @@ Public Class Form1Tests
         Dim adjustment As DomainUpDown = Find(Of DomainUpDown)(form, "BoxSmallMediaAdj")
         Dim length As Control() = {Find(Of Control)(form, "BoxSmallMediaLength"), Find(Of Control)(form, "Label10")}
 
-        Find(Of TabControl)(form, "TabControl1").SelectedTab = Find(Of TabPage)(form, "TabPage1")
+        SelectTab("TabPage1")
         adjustment.DownButton()
         adjustment.DownButton()
         Assert.Equal("Off", adjustment.Text)
