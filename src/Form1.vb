@@ -89,11 +89,11 @@ Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.Event
 
         'page setup
         myConf = "PRINT SPEED:" & Chr(9) & BoxPrintSpeed.Text & strN
-        ' Format with no pattern gives the plain number, e.g. darkness 10 gives "10" and sensor
-        ' level 1.5 gives "1.5". Format follows the current culture, so the decimal separator
-        ' depends on regional settings.
-        myConf = myConf & "PRINT DARKNESS:" & Chr(9) & Format(BoxPrintDarkness.Value) & strN
-        myConf = myConf & "DARKNESS ADJUST:" & Chr(9) & Format(BoxDarknessAdjust.Value) & strN
+        ' With no pattern the value is the plain number, e.g. darkness 10 gives "10" and sensor
+        ' level 1.5 gives "1.5". The invariant culture keeps the decimal point whatever the
+        ' regional settings.
+        myConf = myConf & "PRINT DARKNESS:" & Chr(9) & BoxPrintDarkness.Value.ToString(CultureInfo.InvariantCulture) & strN
+        myConf = myConf & "DARKNESS ADJUST:" & Chr(9) & BoxDarknessAdjust.Value.ToString(CultureInfo.InvariantCulture) & strN
         ' Only the exact text "Direct Thermal" maps to DT. Any other text is sent as TT.
         If StrComp(BoxPrintMethod.Text, "Direct Thermal") = 0 Then
             myConf = myConf & "PRINT METHOD:" & Chr(9) & "DT" & strN
@@ -101,21 +101,21 @@ Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.Event
             myConf = myConf & "PRINT METHOD:" & Chr(9) & "TT" & strN
         End If
         ' "###0.00" always gives two decimals, e.g. 4 gives "4.00" and -0.25 gives "-0.25".
-        myConf = myConf & "CONTINUOUS MEDIA LENGTH:" & Chr(9) & Format(BoxContMediaLength.Value, "###0.00") & strINCH & strN
-        myConf = myConf & "VERTICAL POSITION:" & Chr(9) & Format(BoxVerticalPosition.Value, "###0.00") & strINCH & strN
-        myConf = myConf & "HORIZONTAL SHIFT:" & Chr(9) & Format(BoxHorizontalShift.Value, "###0.00") & strINCH & strN
+        myConf = myConf & "CONTINUOUS MEDIA LENGTH:" & Chr(9) & BoxContMediaLength.Value.ToString("###0.00", CultureInfo.InvariantCulture) & strINCH & strN
+        myConf = myConf & "VERTICAL POSITION:" & Chr(9) & BoxVerticalPosition.Value.ToString("###0.00", CultureInfo.InvariantCulture) & strINCH & strN
+        myConf = myConf & "HORIZONTAL SHIFT:" & Chr(9) & BoxHorizontalShift.Value.ToString("###0.00", CultureInfo.InvariantCulture) & strINCH & strN
         myConf = myConf & "MEDIA SENSOR:" & Chr(9) & BoxMediaSensor.Text & strN
         myConf = myConf & "SMALL MEDIA ADJUSTMENT:" & Chr(9) & BoxSmallMediaAdj.Text & strN
-        myConf = myConf & "SMALL MEDIA LENGTH:" & Chr(9) & Format(BoxSmallMediaLength.Value, "###0.00") & strINCH & strN
+        myConf = myConf & "SMALL MEDIA LENGTH:" & Chr(9) & BoxSmallMediaLength.Value.ToString("###0.00", CultureInfo.InvariantCulture) & strINCH & strN
         myConf = myConf & "SYMBOL SET:" & Chr(9) & BoxSymbolSet.Text & strN
         RawPrinterHelper.SendStringToPrinter(printDialog1.PrinterSettings.PrinterName, myConf)
 
         'system setup
-        myConf = "SENSOR LEVEL:" & Chr(9) & Format(BoxSensorLevel.Value) & strV & strN
+        myConf = "SENSOR LEVEL:" & Chr(9) & BoxSensorLevel.Value.ToString(CultureInfo.InvariantCulture) & strV & strN
         myConf = myConf & "BUZZER SELECT:" & Chr(9) & BoxBuzzerSelect.Text & strN
         myConf = myConf & "METRIC/INCH:" & Chr(9) & BoxMetricInch.Text & strN
         ' This box holds whole numbers but is still sent with two decimals, e.g. 15 gives "15.00".
-        myConf = myConf & "MAX MEDIA LENGTH:" & Chr(9) & Format(BoxMaxMediaLength.Value, "###0.00") & strINCH & strN
+        myConf = myConf & "MAX MEDIA LENGTH:" & Chr(9) & BoxMaxMediaLength.Value.ToString("###0.00", CultureInfo.InvariantCulture) & strINCH & strN
         myConf = myConf & "SETTINGS LOCK:" & Chr(9) & BoxSettingsLock.Text & strN
         myConf = myConf & "KEYBOARD LOCK:" & Chr(9) & BoxKeyboardLock.Text & strN
         myConf = myConf & "CONTROL CODE:" & Chr(9) & BoxControlCode.Text & strN
@@ -127,7 +127,7 @@ Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.Event
         myConf = "AUTOCONFIGURE:" & Chr(9) & BoxAutoConfigure.Text & strN
         myConf = myConf & "FUNCTION SELECT:" & Chr(9) & BoxFunctionSelect.Text & strN
         myConf = myConf & "CUTTER ACTION:" & Chr(9) & BoxCutterAction.Text & strN
-        myConf = myConf & "PAPER POSITION:" & Chr(9) & Format(BoxPaperPosition.Value, "###0.00") & strINCH & strN
+        myConf = myConf & "PAPER POSITION:" & Chr(9) & BoxPaperPosition.Value.ToString("###0.00", CultureInfo.InvariantCulture) & strINCH & strN
         ' The list for the CLP-521Z/621Z/631Z model has no "Label Set", so the value comes from
         ' the box for the selected model.
         If RadioButton2.Checked Then
@@ -140,8 +140,8 @@ Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.Event
         'interface setup
         myConf = "RS-232C BAUD:" & Chr(9) & BoxBaudRate.Text & strN
         myConf = myConf & "RS-232C PARITY:" & Chr(9) & BoxParity.Text & strN
-        myConf = myConf & "RS-232C LENGTH:" & Chr(9) & Format(BoxLength.Value) & strBIT & strN
-        myConf = myConf & "RS-232C STOP BIT:" & Chr(9) & Format(BoxStopBit.Value) & strBIT & strN
+        myConf = myConf & "RS-232C LENGTH:" & Chr(9) & BoxLength.Value.ToString(CultureInfo.InvariantCulture) & strBIT & strN
+        myConf = myConf & "RS-232C STOP BIT:" & Chr(9) & BoxStopBit.Value.ToString(CultureInfo.InvariantCulture) & strBIT & strN
         myConf = myConf & "RS-232C X-ON:" & Chr(9) & BoxXON.Text & strN
         myConf = myConf & "IEEE 1284:" & Chr(9) & BoxIEEE1284.Text & strN
         RawPrinterHelper.SendStringToPrinter(printDialog1.PrinterSettings.PrinterName, myConf)
@@ -187,6 +187,7 @@ Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.Event
     BoxCutterAction.Text = "Backfeed"
     BoxPaperPosition.Value = 0
     BoxModeRepeatKey.Text = "Disabled"
+    BoxModeRepeatKey2.Text = "Disabled"
 
     'interface setup
     BoxBaudRate.Text = "9600"
@@ -235,6 +236,7 @@ Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.Event
     BoxCutterAction.Text = "Backfeed"
     BoxPaperPosition.Value = 0
     BoxModeRepeatKey.Text = "Disabled"
+    BoxModeRepeatKey2.Text = "Disabled"
 
     'interface setup
     BoxBaudRate.Text = "9600"
@@ -280,6 +282,7 @@ Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.Event
     BoxCutterAction.Text = "Backfeed"
     BoxPaperPosition.Value = 0
     BoxModeRepeatKey.Text = "Disabled"
+    BoxModeRepeatKey2.Text = "Disabled"
 
     'interface setup
     BoxBaudRate.Text = "9600"

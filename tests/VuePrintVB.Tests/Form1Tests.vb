@@ -162,10 +162,17 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SendWritesTheConfiguration()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Dim expected As String
+
         Press(Find(Of Button)(form, "Button6"))
         Press(Find(Of Button)(form, "Button3"), "OK")
+        ' Regional settings with a decimal comma send the same text.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Press(Find(Of Button)(form, "Button3"), "OK")
+        Threading.Thread.CurrentThread.CurrentCulture = culture
 
-        Assert.Equal(Lines("~!!", Chr(2) & Chr(27) & "~A",
+        expected = Lines("~!!", Chr(2) & Chr(27) & "~A",
                            "PRINT SPEED:|4 IPS", "PRINT DARKNESS:|10", "DARKNESS ADJUST:|0", "PRINT METHOD:|DT",
                            "CONTINUOUS MEDIA LENGTH:|4.00|INCH", "VERTICAL POSITION:|0.00|INCH",
                            "HORIZONTAL SHIFT:|0.00|INCH", "MEDIA SENSOR:|See Through", "SMALL MEDIA ADJUSTMENT:|Off",
@@ -177,7 +184,8 @@ Public Class Form1Tests
                            "PAPER POSITION:|0.00|INCH", "MODE/REPEAT KEY:|Disabled",
                            "RS-232C BAUD:|9600", "RS-232C PARITY:|None", "RS-232C LENGTH:|8|bits",
                            "RS-232C STOP BIT:|1|bits", "RS-232C X-ON:|Yes", "IEEE 1284:|On",
-                           "END"), Sent())
+                           "END")
+        Assert.Equal(expected & expected, Sent())
     End Sub
 
     <Fact>
