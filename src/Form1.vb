@@ -46,12 +46,9 @@ End Sub
 Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
     Dim printDialog1 As New PrintDialog
     Dim myString As String
-    Dim strFigu As String
 
     ' The command is Chr(2), "Z", "~WC" and CR LF, sent on its own with no header or footer.
-    strFigu = Chr(2) & "Z"
-
-    myString = strFigu & "~WC" & vbCrLf
+    myString = Chr(2) & "Z" & "~WC" & vbCrLf
     printDialog1.PrinterSettings = New System.Drawing.Printing.PrinterSettings
 
     If printDialog1.ShowDialog() = DialogResult.OK Then
